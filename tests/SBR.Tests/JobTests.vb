@@ -26,13 +26,12 @@ Public Class JobTests
 
     ' Step 2: 3 cells, 2 PSTs at 1.5 h, Fe precipitation, the rest at their defaults.
     Private Shared Sub SetProcess(ByVal category As Func(Of SBR.frmProcessSel, RadioButton),
-                                  ByVal effluentP As String, Optional ByVal svi As String = "120",
-                                  Optional ByVal activeFraction As String = "0.5", Optional ByVal cells As String = "3")
+                                  ByVal effluentP As String, Optional ByVal activeFraction As String = "0.5",
+                                  Optional ByVal cells As String = "3")
         With Forms.frmProcessSel
             .Show()
             category(Forms.frmProcessSel).Checked = True
             .txtCellNum.Text = cells
-            .txtDSVI.Text = svi
             .txtKFactor.Text = activeFraction
             .CBoxPSed.Checked = True
             .txtNPST.Text = "2"
