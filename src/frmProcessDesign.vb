@@ -58,7 +58,15 @@ Public Class frmProcessDesign
             ASage = SAge
         End If
         If ProcSel = 3 Then
-            SAge = InputBox("Enter active sludge age within range 12.5-20 days")
+            Dim AgeEntry As String = InputBox("Enter active sludge age within range 12.5-20 days")
+            ' Cancel leaves the results as they were. The N-removal terms take a power of SAge - 10,
+            ' so an age under 10 days is refused too.
+            If AgeEntry = "" Then Exit Sub
+            If Not IsNumeric(AgeEntry) OrElse CDbl(AgeEntry) < 10 Then
+                MsgBox("Active sludge age must be a number of 10 days or more")
+                Exit Sub
+            End If
+            SAge = AgeEntry
             Select Case PSize
                 Case Is <= 1200
                     ASage = 10
@@ -119,7 +127,7 @@ Public Class frmProcessDesign
             AlkReq = AlkDem + 75
         End If
         If ProcSel = 1 Then
-            ENH3 = (PETKN - PEBODD * 0.05) * 1000 / PEDWF
+            ENH3 = (PETKND - PEBODD * 0.05) * 1000 / PEDWF
             PEALK = 0
             PEDN = 0
             PENIT = 0

@@ -5,9 +5,14 @@ Public Class frmProcessSel
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        ' Val returns 0 for blank or non-numeric text instead of throwing.
-        CellNum = Val(txtCellNum.Text)
-        If CellNum < 2 Then MsgBox("No. of cells must be 2 or greater")
+        ' Val returns 0 for blank or non-numeric text instead of throwing. A count under 2 is not
+        ' stored, and the form stays open for another.
+        Dim CellCount As Integer = Val(txtCellNum.Text)
+        If CellCount < 2 Then
+            MsgBox("No. of cells must be 2 or greater")
+            Exit Sub
+        End If
+        CellNum = CellCount
         DSVI = Val(txtDSVI.Text)
         afactor = Val(txtalfaF.Text)
         DOX = Val(TxtDO.Text)
@@ -19,6 +24,9 @@ Public Class frmProcessSel
         If CBoxPSed.Checked = "true" Then
             PST = Val(txtPSTRT.Text)
             NPST = Val(txtNPST.Text)
+        Else
+            PST = 0
+            NPST = 0
         End If
 
         ' The three buttons share one group, so only one branch sets ProcSel.
@@ -44,6 +52,10 @@ Public Class frmProcessSel
             EPNS = txtEP.Text
         End If
 
+        ' An unticked box leaves no dose or precipitant from an earlier visit.
+        PEFeDose = 0
+        PEAlDose = 0
+        MP = 0
         If txtEP.Text <> "" Then
             EP = Val(txtEP.Text)
             ' Chemical P is what remains after 0.01 of PEBOD goes to biomass and the effluent load

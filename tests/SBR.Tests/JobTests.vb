@@ -48,16 +48,15 @@ Public Class JobTests
         Return Forms.frmProcessDesign
     End Function
 
-    ' Answers the modal prompt (MsgBox, MessageBox or InputBox) that the action raises, from a
-    ' timer, so that no test hangs; returns the prompt's caption and texts, or Nothing if none came.
+    ' Answers each modal prompt (MsgBox, MessageBox or InputBox) that the action raises, from a
+    ' timer, so that no test hangs; returns the prompts' captions and texts, or Nothing if none came.
     Private Shared Function Answering(ByVal reply As String, ByVal action As Action) As String
         Dim seen As String = Nothing
         Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick,
                 Sub()
-                    For Each prompt In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
-                        timer.Stop()
-                        seen = prompt.Text & "|" & String.Join("|", prompt.Controls.Cast(Of Control)().Select(Function(c) c.Text))
+                    For Each prompt In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None).ToArray()
+                        seen &= prompt.Text & "|" & String.Join("|", prompt.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & vbLf
                         For Each box In prompt.Controls.OfType(Of TextBox)()
                             box.Text = reply
                         Next
@@ -120,13 +119,26 @@ Public Class JobTests
         Assert.Equal("Not specified", SBR.SBRVar.EPNS)
         Assert.Equal(6.0, SBR.SBRVar.EP, 9)
         Assert.Equal(0, SBR.SBRVar.MPrecip)
+        Assert.Equal(0, SBR.SBRVar.PEFeDose)
+
+        ' The form's defaults, primary sedimentation unticked: no PSTs are left from the visits before.
+        Forms.frmProcessSel.Show()
+        Forms.frmProcessSel.btnOK.PerformClick()
+        Assert.Equal(0, SBR.SBRVar.PST)
+        Assert.Equal(0, SBR.SBRVar.NPST)
     End Sub
 
     <Fact>
     Public Sub SetProcessParametersWarnsOfFewerThanTwoCells()
         LoadData()
+        SetProcess(Function(f) f.rdbN, "1")
+        ' The count is refused, and the form stays open for another.
         Assert.NotNull(Answering("", Sub() SetProcess(Function(f) f.rdbN, "1", cells:="1")))
+        Assert.Equal(3, SBR.SBRVar.CellNum)
+        Assert.True(Forms.frmProcessSel.Visible)
         Assert.Null(Answering("", Sub() SetProcess(Function(f) f.rdbN, "1", cells:="2")))
+        Assert.Equal(2, SBR.SBRVar.CellNum)
+        Assert.True(Forms.frmHome.Visible)
     End Sub
 
     <Fact>
@@ -167,6 +179,13 @@ Public Class JobTests
         Assert.Equal(10.0, SBR.SBRVar.ASage)
         Assert.Equal("4.359", Forms.frmProcessDesign.txtMLSS.Text)
         Assert.Equal("45.98", Forms.frmProcessDesign.txtPeakCO2.Text)
+
+        ' Cancel, text and an age under 10 days leave the results as they were.
+        For Each entry In {"", "abc", "9"}
+            Answering(entry, Sub() Calculate())
+            Assert.Equal(15.0, SBR.SBRVar.SAge)
+            Assert.Equal("4.359", Forms.frmProcessDesign.txtMLSS.Text)
+        Next
     End Sub
 
     <Fact>
@@ -227,6 +246,14 @@ Public Class JobTests
             Assert.Equal("Reactor total vol. (m^3)   2,318.57", sheet.Cell("F18").GetText())
             Assert.Equal("Fe dose (gFe/PE.d)   2.70", sheet.Cell("A41").GetText())
         End Using
+
+        ' No "Sheet1": the save fails, yet Excel is quit and lets go of the file.
+        Using blank As New XLWorkbook()
+            blank.AddWorksheet("Other")
+            blank.SaveAs(path)
+        End Using
+        Assert.ThrowsAny(Of Exception)(Sub() Forms.frmOutputF.Button1.PerformClick())
+        IO.File.Open(path, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Dispose()
         IO.File.Delete(path)
     End Sub
 End Class
