@@ -12,7 +12,7 @@ Public Class frmOutputF
 
         Dim FilePath As String = txtFilePath.Text
         ' Late-bound COM automation: Excel must be installed, and the file at FilePath must
-        ' already exist or Open throws. Nothing here catches the error.
+        ' already exist or Open throws. The error is shown in a message, and the program goes on.
         Dim AppExcel = CreateObject("Excel.Application")
         ' Quit runs even when Open or a write throws, so no hidden Excel is left running.
         Try
@@ -125,6 +125,8 @@ Public Class frmOutputF
             ' answer it.
             AppExcel.ActiveWorkbook.Save()
             AppExcel.workbooks.close
+        Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             AppExcel.Quit()
             AppExcel = Nothing

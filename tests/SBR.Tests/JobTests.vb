@@ -247,12 +247,12 @@ Public Class JobTests
             Assert.Equal("Fe dose (gFe/PE.d)   2.70", sheet.Cell("A41").GetText())
         End Using
 
-        ' No "Sheet1": the save fails, yet Excel is quit and lets go of the file.
+        ' No "Sheet1": the save fails with a message, and Excel is quit and lets go of the file.
         Using blank As New XLWorkbook()
             blank.AddWorksheet("Other")
             blank.SaveAs(path)
         End Using
-        Assert.ThrowsAny(Of Exception)(Sub() Forms.frmOutputF.Button1.PerformClick())
+        Assert.NotNull(Answering("", Sub() Forms.frmOutputF.Button1.PerformClick()))
         IO.File.Open(path, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Dispose()
         IO.File.Delete(path)
     End Sub
