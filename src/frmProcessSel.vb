@@ -1,4 +1,3 @@
-Imports System.Windows.Forms.TextBox
 Public Class frmProcessSel
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
 
@@ -21,7 +20,7 @@ Public Class frmProcessSel
         Depth = Val(txtDepth.Text)
         SIS = Val(TxtSIS.Text)
         MaxMLSS = Val(TxtMaxMLSS.Text)
-        If CBoxPSed.Checked = "true" Then
+        If CBoxPSed.Checked = True Then
             PST = Val(txtPSTRT.Text)
             NPST = Val(txtNPST.Text)
         Else
