@@ -72,7 +72,6 @@ Public Class frmCycle
 
         'Draw the total time line. Note the format to avoid
         'Numbers causing screen overlap
-        Dim M As Integer = Int(CTD / SBRVar.CellNum)
         Dim MCheck As Double      'Mix time
         Dim ACheck As Double      'Aerate time
         Dim DCheck As Double      'Decant + settle time
